@@ -236,7 +236,7 @@ Partial Public Class Form1
                 ' base and in the fifth argument (2 here, 1 for the corporation). GewSteuer,
                 ' ReihGewerbesteuer, GewErtrag and GewStBaustein2 are read right after this
                 ' call and are not set anywhere else in this method.
-                Call Gewsteuer(Val(Str(combo1.Text)), 1, GewBGL, Hebesatz.Value, 2, GewSteuer, Gewverlustvortrag.Value, ReihGewerbesteuer, GewErtrag, 0, 0, GewStBaustein2)
+                Call Gewsteuer1.Gewsteuer(Val(Str(combo1.Text)), 1, GewBGL, Hebesatz.Value, 2, GewSteuer, Gewverlustvortrag.Value, ReihGewerbesteuer, GewErtrag, 0, 0, GewStBaustein2)
 
                 ' Scaled by holding. Example: tax measure 3,500 at 50 % gives 1,750. This
                 ' share is credited against income tax below.
@@ -244,7 +244,7 @@ Partial Public Class Form1
                 antGewSteuFirma.Value = GewSteuer * Beteiligung.Value / 100
 
                 GewBGLKap = summe + HinzuKap.Value - GeskürzungKap.Value
-                Call Gewsteuer(Val(Str(combo1.Text)), 1, GewBGLKap, Hebesatz.Value, 1, GewSteuerKap, Gewverlustvortrag.Value, ReihGewerbesteuerKap, GewErtragKap, 0, 0, GewStBaustein3)
+                Call Gewsteuer1.Gewsteuer(Val(Str(combo1.Text)), 1, GewBGLKap, Hebesatz.Value, 1, GewSteuerKap, Gewverlustvortrag.Value, ReihGewerbesteuerKap, GewErtragKap, 0, 0, GewStBaustein3)
 
                 'Gewerbesteuer-Verlustvortrag
                 fg.Item(index_fg, 1) = "./. Nutzbarer Gewerbesteuerverlustvortrag"

@@ -142,4 +142,33 @@ Module Gewsteuer1
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' Anrechnung der Gewerbesteuer auf die Einkommensteuer nach § 35 EStG: 1,8 × Messbetrag bis
+    ''' 2007, 3,8 × ab 2008. Höchstens die Einkommensteuer, die auf die gewerblichen Einkünfte
+    ''' entfällt, ab 2008 einschließlich der Steuer auf Thesbetrag (28,25 %) und Nachbetrag (25 %)
+    ''' und höchstens die Gewerbesteuer. Keine Anrechnung ohne positive Steuer oder Einkünfte.
+    ''' </summary>
+    Public Sub anrechGewerbesteuer(ByVal Veranljahr As Integer, ByVal Einkommensteuer As Double, ByVal Thesbetrag As Double, ByVal Nachbetrag As Double, ByVal Meßbetrag As Double, ByVal Gewerbesteuer As Double, ByVal Gewerbeeinkünfte As Double, ByVal Summeeinkünfte As Double, ByRef Anrechnung As Double)
+        Dim Steuer As Double = Einkommensteuer
+        Dim Höchstbetrag As Double
+        If Veranljahr < 2008 Then
+            Anrechnung = 1.8 * Meßbetrag
+        Else
+            Steuer = Einkommensteuer + Thesbetrag * 0.2825 + Nachbetrag * 0.25
+            Anrechnung = 3.8 * Meßbetrag
+        End If
+
+        If Steuer <= 0 Or Gewerbeeinkünfte <= 0 Then
+            Anrechnung = 0
+            Exit Sub
+        ElseIf Gewerbeeinkünfte >= Summeeinkünfte Then
+            Höchstbetrag = Steuer
+        Else
+            Höchstbetrag = Steuer * Gewerbeeinkünfte / Summeeinkünfte
+        End If
+        If Anrechnung > Höchstbetrag Then Anrechnung = Höchstbetrag
+
+        If Veranljahr >= 2008 And Anrechnung > Gewerbesteuer Then Anrechnung = Gewerbesteuer
+    End Sub
 End Module

@@ -8,6 +8,14 @@ Module Module1
     Public mistake As Boolean 'wird als Objekt im Tabelle verändern-Code benötigt, damit wenn ein Fehler erkannt wurde kein weiterer mehr kommt; dann wird die erste Fehlermeldung angezeigt und danach setzt sich die Jahregsschleife im Hauptprogramm nicht fort
     Public Dateifehler, fehlerindex As Integer
     Public berechnenaktion As Byte 'wird nur beim schließen-Ereignis von Rechtsformvergleich benötigt
+    ''' <summary>
+    ''' Form3 stores the choice in berechnenaktion, and rechnen weights the dividend with it: Tarif
+    ''' leaves it to the flat tax, Teileinkünfteverfahren takes 60 % of it into tariff income.
+    ''' </summary>
+    Public Enum Einkunftsart As Byte
+        Tarif = 0
+        Teileinkünfteverfahren = 1
+    End Enum
     Public Programmname As String = " * syvibex-soft.com" 'Programmname für Steuertabellen
     Public Tariflich As Boolean = False
     ''' <summary>
