@@ -106,11 +106,11 @@ Partial Public Class Form1
             If TabC.SelectedIndex = 2 Then
                 hinzurechnungA()
             ElseIf TabC.SelectedIndex = 3 Then
-                hinzurechnungA()
-            ElseIf TabC.SelectedIndex = 4 Then
                 Kürzen()
-            ElseIf TabC.SelectedIndex = 5 Then
+            ElseIf TabC.SelectedIndex = 4 Then
                 zerlegung()
+            ElseIf TabC.SelectedIndex = 5 Then
+                Einkünfteübernehmen()
             ElseIf TabC.SelectedIndex = 6 Then
                 Einkünfteübernehmen()
             ElseIf TabC.SelectedIndex = 7 Then

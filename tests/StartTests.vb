@@ -4,6 +4,7 @@ Public Class StartTests
     <Fact>
     Public Sub StartShowsTrialVersionAndDefaults()
         UI.Run(Sub()
+                   Rechtsformvergleich.My.MyProject.Forms.Form1 = Nothing
                    Dim form = Rechtsformvergleich.My.MyProject.Forms.Form1
                    form.Show()
                    Application.DoEvents()

@@ -63,6 +63,41 @@ Public Module UI
         Return target.GetType().GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(target)
     End Function
 
+    Public Sub SetField(target As Object, name As String, value As Object)
+        target.GetType().GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(target, value)
+    End Sub
+
+    ''' <summary>Brings the tab page that holds the control to the front, as a user does.</summary>
+    Public Sub ShowTab(c As Control)
+        While Not TypeOf c Is TabPage
+            c = c.Parent
+        End While
+        DirectCast(c.Parent, TabControl).SelectedTab = DirectCast(c, TabPage)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks the dialog's button with that text; True where there is one.</summary>
+    Public Function Press(dialog As Control, text As String) As Boolean
+        For Each c As Control In dialog.Controls
+            If TypeOf c Is Button AndAlso c.Text = text Then
+                DirectCast(c, Button).PerformClick()
+                Return True
+            End If
+            If Press(c, text) Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>Answers a file dialog: types the path as its file name and presses the button.</summary>
+    Public Function FileDialog(path As String, button As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   For Each c As Control In f.Controls
+                       If c.GetType() Is GetType(ComboBox) AndAlso DirectCast(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = path
+                   Next
+                   Return Press(f, button)
+               End Function
+    End Function
+
     ''' <summary>
     ''' Answers the next modal dialogs: each time one opens, answer gets it and closes it. Returns
     ''' the titles and texts of the dialogs it saw.
