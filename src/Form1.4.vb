@@ -117,6 +117,8 @@ Partial Public Class Form1
             HelpProvider1.HelpNamespace = My.Application.Info.DirectoryPath & "\Firmensteuern.chm"
             Me.Location = New Point(0, 0)
             fg.AllowEditing = False
+            ' The interest-limit block of rechnen lands in the result grid.
+            fgZ = fg
             ' neu runs after all tooltips are set and before the version check, so the status
             ' label is filled last.
             Me.neu()

@@ -754,9 +754,9 @@ Partial Public Class Form1
                 fg.Item(index_fg, 4) = Abgeltungsteuer3
 
                 'Solidaritätszuschlag auf die Einkommensteuer nach Anrechnung der Gewerbesteuer
-                Call Solzuschlag(CInt(combo1.Text), Einkommenoest1 - anrechenbareGewerbesteuer1, combo2.SelectedIndex, Thesbetrag, Nachbetrag, Solidaritätszuschlag1)
-                Call Solzuschlag(CInt(combo1.Text), Einkommenoest2 - anrechenbareGewerbesteuer2, combo2.SelectedIndex, 0, 0, Solidaritätszuschlag2)
-                Call Solzuschlag(CInt(combo1.Text), EinkommenoestTariflich - anrechenbareGewerbesteuer2Tariflich, combo2.SelectedIndex, 0, 0, Solidaritätszuschlag2tariflich)
+                Call Solzuschlag(CInt(combo1.Text), Einkommenoest1 - anrechenbareGewerbesteuer1, combo2.SelectedIndex + 1, Thesbetrag, Nachbetrag, Solidaritätszuschlag1)
+                Call Solzuschlag(CInt(combo1.Text), Einkommenoest2 - anrechenbareGewerbesteuer2, combo2.SelectedIndex + 1, 0, 0, Solidaritätszuschlag2)
+                Call Solzuschlag(CInt(combo1.Text), EinkommenoestTariflich - anrechenbareGewerbesteuer2Tariflich, combo2.SelectedIndex + 1, 0, 0, Solidaritätszuschlag2tariflich)
 
                 index_fg += 1
                 fg.Item(index_fg, 1) = "Solidaritätszuschlag"

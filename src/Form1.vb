@@ -68,8 +68,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' fgZ is declared without WithEvents, so no Handles clause can bind to it. Handlers must be
     ''' attached with AddHandler. They must also be removed with RemoveHandler before fgZ is pointed
-    ''' at another grid, or the old grid keeps calling them. fgZ is Nothing until something assigns
-    ''' a grid.
+    ''' at another grid, or the old grid keeps calling them. Form1_Load points it at fg, the grid
+    ''' that holds the interest-limit block.
     ''' </summary>
     Private fgZ As C1FlexGrid
 
