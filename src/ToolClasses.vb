@@ -133,13 +133,13 @@ Public Class FlexPdfCreator
                 Try
                     neustart = False
                     pdf.Save(Speicherort & ".pdf")
-                    System.Diagnostics.Process.Start(Speicherort & ".pdf")
                 Catch ex As Exception
                     neustart = True
                     nummer = nummer + 1
                     Speicherort = Excel_Speicherort & "_" & nummer
                 End Try
             Loop While neustart
+            System.Diagnostics.Process.Start(Speicherort & ".pdf")
         Catch
             MsgBox("Es ist bereits eine Datei mit gleichem Namen geöffnet !")
         End Try
