@@ -68,9 +68,9 @@ Public Class EditExitTests
         Using program = Process.Start(start)
             Try
                 Dim window = Xdo("search --sync --name ^Rechtsformvergleich").Split(ChrW(10))(0)
-                Xdo("windowactivate --sync " & window)
+                Xdo("windowactivate --sync " & window & " sleep 2")
                 Xdo("mousemove --window " & window & " 250 190 click 1 key ctrl+a type 4711")
-                Xdo("key Tab mousemove --window " & window & " 37 14 click 1 sleep 0.5 mousemove --window " & window & " 80 163 click 1")
+                Xdo("key Tab mousemove --window " & window & " 37 14 click 1 sleep 1 mousemove --window " & window & " 80 163 click 1")
                 Dim dialog = Xdo("search --sync --name ^Beenden$").Split(ChrW(10))(0)
                 Xdo("windowactivate --sync " & dialog & " key Tab space")
                 Assert.True(program.WaitForExit(10000))
