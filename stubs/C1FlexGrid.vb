@@ -5,6 +5,7 @@ Imports System.ComponentModel
 Imports System.Drawing.Printing
 Imports System.Globalization
 Imports System.IO
+Imports System.Linq
 Imports NPOI.HSSF.UserModel
 Imports NPOI.SS.Util
 
@@ -338,7 +339,7 @@ Namespace C1.Win.C1FlexGrid
             Dim book As New HSSFWorkbook()
             Dim sheet = book.CreateSheet(If(Name = "", "Sheet1", Name))
             Dim formats As New Dictionary(Of String, NPOI.SS.UserModel.ICellStyle)
-            Dim allCols = Shown(0, Cols.Count - 1, False, True)
+            Dim allCols As New List(Of Integer)(Enumerable.Range(0, Cols.Count))
             For c = 0 To Cols.Count - 1
                 sheet.SetColumnWidth(c, Math.Min(255 * 256, Cols(c).Width * 256 \ 7))
                 If Cols(c).Width = 0 Then sheet.SetColumnHidden(c, True)
@@ -421,11 +422,11 @@ Namespace C1.Win.C1FlexGrid
             DrawCells(e.Graphics, Shown(Rows.Fixed, Rows.Count - 1, True), colList, 0, headerHeight - _scroll.Value)
         End Sub
 
-        ''' <summary>The rows (or columns) of first..last that have a size above 0, or all of them.</summary>
-        Private Function Shown(first As Integer, last As Integer, isRow As Boolean, Optional all As Boolean = False) As List(Of Integer)
+        ''' <summary>The rows (or columns) of first..last that have a size above 0.</summary>
+        Private Function Shown(first As Integer, last As Integer, isRow As Boolean) As List(Of Integer)
             Dim list As New List(Of Integer)
             For i = first To last
-                If all OrElse Extent(i, isRow) > 0 Then list.Add(i)
+                If Extent(i, isRow) > 0 Then list.Add(i)
             Next
             Return list
         End Function
