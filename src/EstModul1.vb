@@ -256,7 +256,7 @@ Module EstModul1
             ' Rechnerischer Abzug des Gewerbesteueranteils bei Anwendung von § 32b EstG (Progressionsvorbehalt)
             ' Wird vom Bundesfinanzhof für verfassungswidrig gehalten (2 K  40/10; anhängig beim BVerfG unter 2 BvL 22/10 )
 
-            If Veranlagungsjahr = 2007 And z5 <> 0 And z1 * Veranlagungsart > 250000 And Prog_Gewerbe_Ein > 0 Then
+            If Veranlagungsjahr = 2007 And z5 <> 0 And z1 > 250000 And Prog_Gewerbe_Ein > 0 Then
 
                 ' 2007 with progression income above 250000 (doubled for joint filing): the
                 ' per-person trade share is taxed at the average rate of the 42% zone, the rest of

@@ -172,7 +172,8 @@ Partial Public Class Form1
             Hebsatzzerlegung.GotFocus, HS1.GotFocus, VZ6.GotFocus, AL6.GotFocus, VZ5.GotFocus, VZ4.GotFocus, VZ3.GotFocus, VZ2.GotFocus, VZ1.GotFocus, _
             AL5.GotFocus, AL4.GotFocus, AL3.GotFocus, AL2.GotFocus, AL1.GotFocus, HS5.GotFocus, HS4.GotFocus, HS3.GotFocus, HS2.GotFocus, _
             Kürzung.GotFocus, EstVErlustvortrag.GotFocus, Progeinkommen.GotFocus, Beteiligung.GotFocus, _
-            GesZinsenA.GotFocus, GesMieteA.GotFocus, GesgehaltA.GotFocus, SonderergebnisA.GotFocus, SonderErgebnis.GotFocus
+            GesZinsenA.GotFocus, GesMieteA.GotFocus, GesgehaltA.GotFocus, SonderergebnisA.GotFocus, SonderErgebnis.GotFocus, _
+            HebsatzGSE.GotFocus, GewKorrektur.GotFocus, GSEvorGewSt.GotFocus, BetGSE.GotFocus
         tb = CType(sender, System.Windows.Forms.TextBox)
         wertalt = tb.Text
     End Sub
@@ -275,6 +276,7 @@ Partial Public Class Form1
             Me.Cursor = Cursors.Default
 
         Catch ex As System.Exception
+            Me.Cursor = Cursors.Default
             MsgBox("Fehler: " & ex.Message)
         End Try
 

@@ -25,9 +25,8 @@ Partial Public Class Form1
                 ' If a file name is already known, this writes straight to that file without a
                 ' dialog. Otherwise it opens Save As, where the user can still cancel.
                 speichern()
-                ' The close is cancelled only when abbruch is True. speichern goes directly to
-                ' speicherkern when Dateiname is set, and that path does not touch abbruch in this
-                ' method chain.
+                ' The close is cancelled only when abbruch is True: the user cancelled Save As, or
+                ' the save failed.
                 If abbruch = True Then
                     e.Cancel = True
                 End If
@@ -199,15 +198,16 @@ Partial Public Class Form1
                 ' when speicherkern runs.
                 speicherkern()
                 ' This is reached only if speicherkern returns without an exception. A failing
-                ' save jumps to the catch and leaves abbruch at its previous value.
+                ' save jumps to the catch, which sets abbruch.
                 abbruch = False
             Else
                 abbruch = True
             End If
         Catch
-            ' Errors are shown only in the status bar and are not passed on, so callers cannot
-            ' tell a failed save from a successful one.
+            ' Errors are shown only in the status bar and are not passed on; abbruch tells callers
+            ' that nothing was saved.
             TTs.Text = fehlertext
+            abbruch = True
         End Try
     End Sub
 
@@ -225,6 +225,7 @@ Partial Public Class Form1
             If Dateiname <> "" Then
                 SaveFileDialog1.FileName = Dateiname
                 speicherkern()
+                abbruch = False
             Else
                 ' Clearing the name makes the dialog open without a name left over from an earlier
                 ' file.
@@ -235,6 +236,7 @@ Partial Public Class Form1
             ' speichernunter catches its own errors, so this catch mainly covers speicherkern on
             ' the direct path with a known file.
             TTs.Text = fehlertext
+            abbruch = True
         End Try
     End Sub
 

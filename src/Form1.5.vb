@@ -18,8 +18,8 @@ Partial Public Class Form1
             If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Dateiname = OpenFileDialog1.FileName
                 ' Title and status text are set before any record is read. If a read then fails,
-                ' the title still names this file while the status text is replaced by the error
-                ' text.
+                ' both are replaced and the file name is dropped, so no later save writes the mixed
+                ' fields into this file.
                 Me.Text = "Rechtsformvergleich" & Programmname & "     " & Dateiname
                 TTs.Text = Dateiname
                 TabC.SelectedIndex = 0
@@ -230,6 +230,8 @@ Partial Public Class Form1
             ' A failure partway through leaves the fields read so far in place and all later
             ' fields with their previous values.
             FileClose(1)
+            Dateiname = ""
+            Me.Text = "Rechtsformvergleich" & Programmname
             TTs.Text = fehlertext
         End Try
         FileClose(1)

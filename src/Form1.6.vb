@@ -404,9 +404,10 @@ Partial Public Class Form1
 
     Catch
       ' Any failing write ends the save here; records already written stay in the file, later ones
-      ' are not written.
+      ' are not written. The failure is passed on to the caller.
       FileClose(1)
       TTs.Text = fehlertext
+      Throw
     End Try
     FileClose(1)
   End Sub

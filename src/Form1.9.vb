@@ -634,9 +634,9 @@ Partial Public Class Form1
 
                 Call EstModul(fg, zvEKap, Progeinkommen.Value, combo2.SelectedIndex + 1, Val(Str(combo1.Text)), Einkommenoest2, zschatztemp2, GSE.Value, 0, SArbeit.Value + LuF.Value, EinkGesKap, 0)
 
-                ' The corporate variant gets the firm's tax measure share but only the
-                ' partner's own trade tax, with no retained or deferred amounts.
-                Call anrechGewerbesteuer(CInt(CDbl(combo1.Text)), Einkommenoest2, 0, 0, GSEMessbetrag.Value + GesmessbetragFirma.Value, antGewSteu.Value, GSE.Value, EinkgesSummeKap, anrechenbareGewerbesteuer2)
+                ' The corporate variant gets only the partner's own tax measure and trade tax,
+                ' with no retained or deferred amounts.
+                Call anrechGewerbesteuer(CInt(CDbl(combo1.Text)), Einkommenoest2, 0, 0, GSEMessbetrag.Value, antGewSteu.Value, GSE.Value, EinkgesSummeKap, anrechenbareGewerbesteuer2)
 
                 If KapitalTempKap > 0 Then
                     Abgeltungsteuer1 = 0.25 * KapitalTempKap

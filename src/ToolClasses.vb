@@ -19,42 +19,45 @@ Module ExcelExport1
         Dim neustart As Boolean
 
         fg.Rows.Fixed = 0
-        ' Any exception from SaveExcel, such as a file still open, retries under Excel_Speicherort
-        ' & "_1", then "_2", and so on. The suffix is built from Excel_Speicherort, not from the
-        ' passed Speicherort.
-        Do
-            Try
-                neustart = False
-                fg.SaveExcel(Speicherort & ".xls", C1.Win.C1FlexGrid.FileFlags.SaveMergedRanges)
-            Catch
-                neustart = True
-                nummer = nummer + 1
-                Speicherort = Excel_Speicherort & "_" & nummer
-            End Try
-        Loop While neustart
+        Try
+            ' An exception from SaveExcel where the file exists, such as a file still open,
+            ' retries under Excel_Speicherort & "_1", then "_2", and so on; any other is passed on.
+            ' The suffix is built from Excel_Speicherort, not from the passed Speicherort.
+            Do
+                Try
+                    neustart = False
+                    fg.SaveExcel(Speicherort & ".xls", C1.Win.C1FlexGrid.FileFlags.SaveMergedRanges)
+                Catch When System.IO.File.Exists(Speicherort & ".xls")
+                    neustart = True
+                    nummer = nummer + 1
+                    Speicherort = Excel_Speicherort & "_" & nummer
+                End Try
+            Loop While neustart
 
-        ' Reload under the name that succeeded, so the print settings land in the same file.
-        book.Load(Speicherort & ".xls")
+            ' Reload under the name that succeeded, so the print settings land in the same file.
+            book.Load(Speicherort & ".xls")
 
-        sheet = book.Sheets(0)
-        ' Freezing the first sheet row takes over the role of the fixed grid row cleared above.
-        sheet.Rows.Frozen = 1
+            sheet = book.Sheets(0)
+            ' Freezing the first sheet row takes over the role of the fixed grid row cleared above.
+            sheet.Rows.Frozen = 1
 
-        ps = sheet.PrintSettings
+            ps = sheet.PrintSettings
 
-        If Querformat = True Then ps.Landscape = True Else ps.Landscape = False
-        ps.MarginTop = 1.0
-        ps.MarginBottom = 1.2
-        ps.Header = Kopfzeile
-        ps.Footer = Fußzeile
-        ps.MarginHeader = 0.3
-        ps.MarginFooter = 0.3
+            If Querformat = True Then ps.Landscape = True Else ps.Landscape = False
+            ps.MarginTop = 1.0
+            ps.MarginBottom = 1.2
+            ps.Header = Kopfzeile
+            ps.Footer = Fußzeile
+            ps.MarginHeader = 0.3
+            ps.MarginFooter = 0.3
 
-        book.Save(Speicherort & ".xls")
+            book.Save(Speicherort & ".xls")
 
-        System.Diagnostics.Process.Start(Speicherort & ".xls")
+            System.Diagnostics.Process.Start(Speicherort & ".xls")
 
-        fg.Rows.Fixed = 1
+        Finally
+            fg.Rows.Fixed = 1
+        End Try
 
     End Sub
 
@@ -103,6 +106,8 @@ Public Class FlexPdfCreator
                         frow = count2 + 1
                     End If
                 Next
+                ' and start the next column band
+                fcol = count1 + 1
             End If
         Next
 
@@ -133,7 +138,7 @@ Public Class FlexPdfCreator
                 Try
                     neustart = False
                     pdf.Save(Speicherort & ".pdf")
-                Catch ex As Exception
+                Catch ex As Exception When System.IO.File.Exists(Speicherort & ".pdf")
                     neustart = True
                     nummer = nummer + 1
                     Speicherort = Excel_Speicherort & "_" & nummer

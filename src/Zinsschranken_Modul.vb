@@ -5,8 +5,8 @@ Module Zinsschranken_Modul
     ''' returns the non-deductible interest from row 14.
     ''' </summary>
     Sub Zinsschranke_Berechnen(ByVal massgeblicher_Gewinn As Double, ByVal Zinsaufwand As Double, ByVal Zinsertrag As Double, ByVal Afa As Double, ByVal Zinsvortrag As Double, ByVal Prozent30_EBITDA As Double, ByVal EBITDA_Vortrag As Double, ByRef Zinsschranke As Double, ByRef Verbrauch_Zinsvortrag As Double, ByVal Jahr As Double, ByVal vorschub As Integer, ByRef fgZ As C1.Win.C1FlexGrid.C1FlexGrid, ByVal Spalte As Integer)
+        Dim fgZinsschranke As New C1.Win.C1FlexGrid.C1FlexGrid
         Try
-            Dim fgZinsschranke As New C1.Win.C1FlexGrid.C1FlexGrid
             ' If net interest is below 3,000,000 or the year is before 2008, only the message row
             ' is written and the result is 0.
             If Zinsaufwand - Zinsertrag < 3000000 Or Jahr < 2008 Then
@@ -108,6 +108,7 @@ Module Zinsschranken_Modul
             fgZinsschranke(13, 2) = fgZinsschranke(3, 2) - fgZinsschranke(2, 2) - fgZinsschranke(14, 2)
             fgZinsschranke(15, 2) = fgZinsschranke(1, 2) + fgZinsschranke(14, 2)
             Zinsschranke = fgZinsschranke(14, 2)
+            Verbrauch_Zinsvortrag = fgZinsschranke(19, 2)
 
             ' Rows 0 and 1 (year, profit) are not copied. Blank rows 9, 16 and 21 are copied as
             ' empty cells.
@@ -122,6 +123,8 @@ Module Zinsschranken_Modul
             ' ByRef results keep whatever was assigned before the error.
             MsgBox("Fehler: " & ex.Message)
 
+        Finally
+            fgZinsschranke.Dispose()
         End Try
 
 

@@ -124,4 +124,24 @@ Public Class CalculateTests
         Gewsteuer1.anrechGewerbesteuer(2007, 0, 10000, 0, 1000, 10000, 50000, 50000, credit)
         Assert.Equal(0.0, credit)
     End Sub
+
+    ''' <summary>2007, joint filing with progression income: the 45 % zone starts above 250.000 a person.</summary>
+    <Fact>
+    Public Sub JointFilingIn2007BelowTheTopZoneKeepsTheTariff()
+        Dim tax, surcharge As Single
+        ' A person: 150.000 with progression income, 140.000 without; 0,42 * 150.000 - 7.914 = 55.086.
+        EstModul1.EstModul(Nothing, 280000, 20000, 2, 2007, tax, surcharge, 100000, 0, 0, 0, 0)
+        Assert.Equal(2 * Fix(140000 * 55086.0 / 150000), CDbl(tax))
+    End Sub
+
+    <Fact>
+    Public Sub InterestLimitReportsTheUsedCarryforward()
+        Dim limit As Double
+        Dim used As Double = 123
+        ' EBITDA 24.700.000: 30 % leave room above the net interest of 4.500.000 and the
+        ' carryforward of 1.000.000, which is used in full.
+        Zinsschranken_Modul.Zinsschranke_Berechnen(20000000, 5000000, 500000, 200000, 1000000, 0, 0, limit, used, 2015, 0, New C1.Win.C1FlexGrid.C1FlexGrid(), 2)
+        Assert.Equal(-1000000.0, limit)
+        Assert.Equal(1000000.0, used)
+    End Sub
 End Class

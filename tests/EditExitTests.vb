@@ -46,6 +46,11 @@ Public Class EditExitTests
                    Assert.StartsWith("Beenden|", seen.Single())
                    Assert.True(form.Visible)
 
+                   ' A failed save keeps the program open.
+                   UI.SetField(form, "Dateiname", IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"), "x.RFV"))
+                   UI.Answering(Function(f) UI.Press(f, "Yes"), Sub() form.Close())
+                   Assert.False(form.IsDisposed)
+
                    UI.SetField(form, "Dateiname", path)
                    UI.Answering(Function(f) UI.Press(f, "Yes"), Sub() form.Close())
                    Assert.True(IO.File.Exists(path))

@@ -28,6 +28,17 @@ Public Class InputTests
                    form.Beteiligung.Focus()
                    Application.DoEvents()
                    Assert.False(Changed(form))
+
+                   ' A field of other trade income is compared with its own old value.
+                   form.GSEvorGewSt.Value = 1000
+                   UI.ShowTab(form.GSEvorGewSt)
+                   form.GSEvorGewSt.Focus()
+                   Application.DoEvents()
+                   form.GSEvorGewSt.Text = form.Beteiligung.Text
+                   UI.ShowTab(form.Progeinkommen)
+                   form.Progeinkommen.Focus()
+                   Application.DoEvents()
+                   Assert.True(Changed(form))
                End Sub)
     End Sub
 

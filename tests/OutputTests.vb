@@ -54,6 +54,14 @@ Public Class OutputTests
                        Assert.Equal("Rechtsformvergleich", sheet.Header.Center)
                        Assert.Equal("Seite: &P/&N", sheet.Footer.Right)
                    End Using
+                   Assert.Equal(1, form.fg.Rows.Fixed)
+                   ' A folder that is missing ends the export with a message.
+                   Dim folder = Excel_Speicherort
+                   Excel_Speicherort = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"), "x")
+                   Dim seen = UI.Answering(Function(f) UI.Press(f, "OK"), Sub() form.ToolStripExcel.PerformClick())
+                   Excel_Speicherort = folder
+                   Assert.Single(seen)
+                   Assert.Equal(1, form.fg.Rows.Fixed)
                End Sub)
     End Sub
 
@@ -75,6 +83,25 @@ Public Class OutputTests
                    End Using
                    ' Only a failed save is retried under another name.
                    Assert.False(IO.File.Exists(Excel_Speicherort & "_1.pdf"))
+                   ' A folder that is missing ends the export with a message.
+                   Dim folder = Excel_Speicherort
+                   Excel_Speicherort = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"), "x")
+                   Dim seen = UI.Answering(Function(f) UI.Press(f, "OK"), Sub() form.Export.PerformClick())
+                   Excel_Speicherort = folder
+                   Assert.Single(seen)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PdfTilesFollowTheColumnBands()
+        UI.Run(Sub()
+                   Dim fg = Calculated().fg
+                   For c = 0 To fg.Cols.Count - 1
+                       fg.Cols(c).UserData = If(c = 2, "*", Nothing)
+                   Next
+                   Dim images = DirectCast(UI.Field(New FlexPdfCreator(fg, "", "", False), "_images"), ArrayList)
+                   Dim whole = fg.CreateImage(fg.Rows.Fixed, fg.Cols.Fixed, fg.Rows.Fixed, fg.Cols.Count - 1).Width
+                   Assert.Equal(whole, images(0).Width + images(images.Count \ 2).Width)
                End Sub)
     End Sub
 End Class
