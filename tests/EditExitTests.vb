@@ -46,8 +46,13 @@ Public Class EditExitTests
                    Assert.StartsWith("Beenden|", seen.Single())
                    Assert.True(form.Visible)
 
-                   ' A failed save keeps the program open.
-                   UI.SetField(form, "Dateiname", IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"), "x.RFV"))
+                   ' A failed save keeps the program open, to the known file or through Save As.
+                   Dim missing = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"), "x.RFV")
+                   UI.SetField(form, "abbruch", False)
+                   seen = UI.Answering(Function(f) UI.Press(f, "Yes") OrElse UI.FileDialog(missing, "Save")(f), Sub() form.Close())
+                   Assert.Equal(2, seen.Count)
+                   Assert.False(form.IsDisposed)
+                   UI.SetField(form, "abbruch", False)
                    UI.Answering(Function(f) UI.Press(f, "Yes"), Sub() form.Close())
                    Assert.False(form.IsDisposed)
 
