@@ -181,7 +181,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Asks for a target file, stores it as the current file and saves. abbruch records whether the
-    ''' user cancelled the dialog.
+    ''' user cancelled the dialog or the save failed.
     ''' </summary>
     Private Sub speichernunter()
         Try
