@@ -9,6 +9,17 @@ Public Class OutputTests
         Return form
     End Function
 
+    ''' <summary>Presses the export button with the export folder missing; returns the dialogs seen.</summary>
+    Private Shared Function ExportToMissingFolder(button As ToolStripItem) As List(Of String)
+        Dim folder = Excel_Speicherort
+        Excel_Speicherort = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"), "x")
+        Try
+            Return UI.Answering(Function(f) UI.Press(f, "OK"), Sub() button.PerformClick())
+        Finally
+            Excel_Speicherort = folder
+        End Try
+    End Function
+
     <Fact>
     Public Sub PrintShowsThePreviewOfTheGrid()
         UI.Run(Sub()
@@ -56,11 +67,7 @@ Public Class OutputTests
                    End Using
                    Assert.Equal(1, form.fg.Rows.Fixed)
                    ' A folder that is missing ends the export with a message.
-                   Dim folder = Excel_Speicherort
-                   Excel_Speicherort = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"), "x")
-                   Dim seen = UI.Answering(Function(f) UI.Press(f, "OK"), Sub() form.ToolStripExcel.PerformClick())
-                   Excel_Speicherort = folder
-                   Assert.Single(seen)
+                   Assert.Single(ExportToMissingFolder(form.ToolStripExcel))
                    Assert.Equal(1, form.fg.Rows.Fixed)
                End Sub)
     End Sub
@@ -84,11 +91,7 @@ Public Class OutputTests
                    ' Only a failed save is retried under another name.
                    Assert.False(IO.File.Exists(Excel_Speicherort & "_1.pdf"))
                    ' A folder that is missing ends the export with a message.
-                   Dim folder = Excel_Speicherort
-                   Excel_Speicherort = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"), "x")
-                   Dim seen = UI.Answering(Function(f) UI.Press(f, "OK"), Sub() form.Export.PerformClick())
-                   Excel_Speicherort = folder
-                   Assert.Single(seen)
+                   Assert.Single(ExportToMissingFolder(form.Export))
                End Sub)
     End Sub
 
