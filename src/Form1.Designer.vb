@@ -920,11 +920,11 @@ Partial Class Form1
         Me.HinzuKap.MaxLength = 3
         Me.HinzuKap.Name = "HinzuKap"
         Me.HinzuKap.NumericInputKeys = CType(232, C1.Win.C1Input.NumericInputKeyFlags)
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
+        InitializeComponentFirma()
+        InitializeComponentHinzurechnung()
+        InitializeComponentZerlegung()
+        InitializeComponentPrivat()
+        InitializeComponentSymbolleiste()
     End Sub
 
 End Class

@@ -5,7 +5,7 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeComponentSymbolleiste()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.GSEFirma.EditFormat.FormatType = CType(6, C1.Win.C1Input.FormatTypeEnum)
         Me.GSEFirma.EditFormat.Inherit = CType(220, C1.Win.C1Input.FormatInfoInheritFlags)

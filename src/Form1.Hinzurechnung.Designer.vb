@@ -2,7 +2,7 @@ Partial Class Form1
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeComponentHinzurechnung()
         Me.TabPage5.Controls.Add(Me.H7E)
         Me.TabPage5.Controls.Add(Me.H6E)
         Me.TabPage5.Controls.Add(Me.H5E)
