@@ -335,15 +335,15 @@ Partial Public Class Form1
     Private Sub GSEBerechnen()
         leeren()
         Dim GSEgesetz, gewSteuer As Double
-        Dim hg As Double
-        Dim esta As Double
-        Dim i1 As Integer
-        Dim esth As Double
-        Dim i0 As Integer
-        Dim ests As Double
+        Dim verlustvortrag As Double
+        Dim messbetrag As Double
+        Dim eür As Integer
+        Dim gewerbeertrag As Double
+        Dim berechnungsmethode As Integer
+        Dim nutzbarerVerlustvortrag As Double
         GSEgesetz = GSEvorGewSt.Value + GewKorrektur.Value
-        ' Only gewSteuer and esta are read below; the other results are not used.
-        Call Gewsteuer1.Gewsteuer(Val(Str(combo1.Text)), 1, CStr(GSEgesetz), CStr(HebsatzGSE.Value), 2, gewSteuer, hg, esta, esth, i0, i1, ests)
+        ' Only gewSteuer and messbetrag are read below; the other results are not used.
+        Call Gewsteuer1.Gewsteuer(Val(Str(combo1.Text)), 1, CStr(GSEgesetz), CStr(HebsatzGSE.Value), 2, gewSteuer, verlustvortrag, messbetrag, gewerbeertrag, berechnungsmethode, eür, nutzbarerVerlustvortrag)
 
 
         ' Before 2008 the share is taken of the profit less trade tax, from 2008 of the full
@@ -356,7 +356,7 @@ Partial Public Class Form1
             GSE.Value = (GSEvorGewSt.Value * BetGSE.Value) / 100
         End If
 
-        GSEMessbetrag.Value = (esta * BetGSE.Value) / 100
+        GSEMessbetrag.Value = (messbetrag * BetGSE.Value) / 100
         antGewSteu.Value = (gewSteuer * BetGSE.Value) / 100
     End Sub
 

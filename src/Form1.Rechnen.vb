@@ -21,21 +21,20 @@ Partial Public Class Form1
         Dim Abgeltungsteuer1, Abgeltungsteuer2, Abgeltungsteuer3 As Double
         Dim anrechenbareGewerbesteuer1, anrechenbareGewerbesteuer2, anrechenbareGewerbesteuer2Tariflich As Double
         Dim Zwischenentnahme, ausgeschüttet As Double
-        Dim Hilfswert1, Hilfswert2, Hilfswert3, Hilfswert4, Hilfswert5, Hilfswert6 As Double
         Dim Einkommenoest1, Einkommenoest2, EinkommenoestTariflich As Double
         Dim esto1, esto2, esto3 As Double
         Dim zschatztemp1, zschatztemp2, zschatztemp3 As Double
         Dim GewErtrag, GewErtragKap As Double
         Dim GewSteuer, GewSteuerKap As Double
         Dim ReihGewerbesteuer, ReihGewerbesteuerKap, GewStBaustein2, GewStBaustein3 As Double
-        Dim sume, summe As Double
+        Dim summe, summeKap As Double
         Dim GewBGL, GewBGLKap, GewBGL_nachVortrag, GewBGLKap_nachVortrag As Double
         Dim KöStBGL, KöStKap, SoliKap As Double
         Dim EinkgesSummeünf2, EinkgesSummeünf2Kap, EinkgesSummeünf2tariflich, EinkgesSummeünf2thes, zvEKap, zvETariflich As Double
         Dim KiStsatz, Kappungssatz, KiStKappung1, KiStKappung2, KiStKappung3, KiSt1, KiSt2, KiSt3 As Double
         Dim spitzensteuersatz, spitzensteuersatzKap As Double
         Dim Ges_Miete_Zinsen_Gehalt, Ges_Miete_Zinsen_GehaltA As Double
-        Dim index_fg, index_so_einkünfte As Integer
+        Dim index_fg As Integer
         Dim JahresüberschussNachGewSt, Gewinn_nach_GewSt As Double
         Dim so_Einkünfte_übrige, so_Einkünfte_Kap, so_Einkünfte_tariflich As Double
         Dim Einkommen, Kapital, KapitalTemp, KapitalTempKap As Double
@@ -57,15 +56,9 @@ Partial Public Class Form1
                 reply = MsgBox(prompt, MsgBoxStyle.OkOnly, "OK")
             End If
 
-            Hilfswert1 = 0
-            Hilfswert2 = 0
             Zins_temp = 0
             ZinsTempKap = 0
-            Hilfswert3 = 0
             GewErtrag = 0
-            Hilfswert4 = 0
-            Hilfswert5 = 0
-            Hilfswert6 = 0
             index_fg = 2
 
             GroupBox15.Select()
@@ -147,12 +140,12 @@ Partial Public Class Form1
                 ' Index 1 adds the shareholder payment back, index 0 leaves it out. Any other
                 ' index, including -1 when nothing is selected, would scale the amount instead
                 ' of switching it. SonderErgebnis is subtracted here.
-                sume = Jahresüberschuss.Value + nabzBA.Value - stfrErträge.Value + Bilanzkorrektur.Value + Gesgehalt.Value * combo6.SelectedIndex + GesMiete.Value * combo7.SelectedIndex + GesZinsen.Value * combo8.SelectedIndex - SonderErgebnis.Value
+                summe = Jahresüberschuss.Value + nabzBA.Value - stfrErträge.Value + Bilanzkorrektur.Value + Gesgehalt.Value * combo6.SelectedIndex + GesMiete.Value * combo7.SelectedIndex + GesZinsen.Value * combo8.SelectedIndex - SonderErgebnis.Value
 
                 ' Corporate base. (1 - SelectedIndex) deducts a shareholder payment only when
                 ' its combo is at index 0. Example: surplus 100,000 and salary 30,000 with
                 ' combo6 at 0 gives 70,000 before the other items.
-                summe = Jahresüberschuss.Value + nabzBA.Value - stfrErträge.Value + Bilanzkorrektur.Value - Gesgehalt.Value * (1 - combo6.SelectedIndex) - GesMiete.Value * (1 - combo7.SelectedIndex) - GesZinsen.Value * (1 - combo8.SelectedIndex)
+                summeKap = Jahresüberschuss.Value + nabzBA.Value - stfrErträge.Value + Bilanzkorrektur.Value - Gesgehalt.Value * (1 - combo6.SelectedIndex) - GesMiete.Value * (1 - combo7.SelectedIndex) - GesZinsen.Value * (1 - combo8.SelectedIndex)
 
                 '2. Zinsschranke
                 fg.Item(102, 1) = "Zinsschranke"
@@ -192,15 +185,15 @@ Partial Public Class Form1
                 fg.Item(111, 3) = 0
 
                 fg.Item(113, 1) = "= Gewinn vor Gewerbesteuer"
-                fg.Item(113, 2) = sume
-                fg.Item(113, 3) = summe
+                fg.Item(113, 2) = summe
+                fg.Item(113, 3) = summeKap
 
                 ' Interest limit detail uses the fixed rows 102 to 113. Row 113 and column 2
                 ' or 3 are passed as where each variant writes. zinsschranke and
                 ' zinsschrankeKap are read right after these calls and are not set elsewhere
                 ' in this method.
-                Call Zinsschranken_Modul.Zinsschranke_Berechnen(sume, Zinsaufwand.Value, Zinsertrag.Value, Afa.Value, Zinsvortrag.Value, 0.3 * EBITDA, EBITDA_Vortrag.Value, zinsschranke, Zins_temp, Val(Str(combo1.Text)), 113, fg, 2)
-                Call Zinsschranken_Modul.Zinsschranke_Berechnen(summe, Zinsaufwand.Value, Zinsertrag.Value, Afa.Value, Zinsvortrag.Value, 0.3 * EBITDAKap, EBITDA_Vortrag.Value, zinsschrankeKap, ZinsTempKap, Val(Str(combo1.Text)), 113, fg, 3)
+                Call Zinsschranken_Modul.Zinsschranke_Berechnen(summe, Zinsaufwand.Value, Zinsertrag.Value, Afa.Value, Zinsvortrag.Value, 0.3 * EBITDA, EBITDA_Vortrag.Value, zinsschranke, Zins_temp, Val(Str(combo1.Text)), 113, fg, 2)
+                Call Zinsschranken_Modul.Zinsschranke_Berechnen(summeKap, Zinsaufwand.Value, Zinsertrag.Value, Afa.Value, Zinsvortrag.Value, 0.3 * EBITDAKap, EBITDA_Vortrag.Value, zinsschrankeKap, ZinsTempKap, Val(Str(combo1.Text)), 113, fg, 3)
 
                 fg.Item(index_fg, 1) = "+ Zinsschranke"
                 fg.Item(index_fg, 2) = zinsschranke
@@ -210,11 +203,11 @@ Partial Public Class Form1
 
                 ' The interest limit amount is added back to both profits before the trade tax
                 ' add-backs.
-                sume += zinsschranke
-                summe += zinsschrankeKap
+                summe += zinsschranke
+                summeKap += zinsschrankeKap
                 fg.Item(index_fg, 1) = "= Gewinn vor Gewerbesteuer"
-                fg.Item(index_fg, 2) = sume
-                fg.Item(index_fg, 3) = summe
+                fg.Item(index_fg, 2) = summe
+                fg.Item(index_fg, 3) = summeKap
 
                 '3. Hinzurechnungen und Kürzungen
                 index_fg += 1
@@ -231,7 +224,7 @@ Partial Public Class Form1
 
                 index_fg += 1
 
-                GewBGL = sume + Hinzu.Value - GesKürzung.Value
+                GewBGL = summe + Hinzu.Value - GesKürzung.Value
                 ' Both trade tax calls get the same loss carryforward. They differ only in the
                 ' base and in the fifth argument (2 here, 1 for the corporation). GewSteuer,
                 ' ReihGewerbesteuer, GewErtrag and GewStBaustein2 are read right after this
@@ -243,7 +236,7 @@ Partial Public Class Form1
                 GesmessbetragFirma.Value = ReihGewerbesteuer * Beteiligung.Value / 100
                 antGewSteuFirma.Value = GewSteuer * Beteiligung.Value / 100
 
-                GewBGLKap = summe + HinzuKap.Value - GeskürzungKap.Value
+                GewBGLKap = summeKap + HinzuKap.Value - GeskürzungKap.Value
                 Call Gewsteuer1.Gewsteuer(Val(Str(combo1.Text)), 1, GewBGLKap, Hebesatz.Value, 1, GewSteuerKap, Gewverlustvortrag.Value, ReihGewerbesteuerKap, GewErtragKap, 0, 0, GewStBaustein3)
 
                 'Gewerbesteuer-Verlustvortrag
@@ -279,17 +272,17 @@ Partial Public Class Form1
                 ' Before 2008 trade tax reduces the trade income. From 2008 the full profit
                 ' before trade tax is shown.
                 If CDbl(combo1.Text) < 2008 Then
-                    fg.Item(index_fg, 2) = sume - GewSteuer
-                    fg.Item(index_fg, 3) = summe - GewSteuerKap
+                    fg.Item(index_fg, 2) = summe - GewSteuer
+                    fg.Item(index_fg, 3) = summeKap - GewSteuerKap
                 Else
-                    fg.Item(index_fg, 2) = sume
-                    fg.Item(index_fg, 3) = summe
+                    fg.Item(index_fg, 2) = summe
+                    fg.Item(index_fg, 3) = summeKap
                 End If
 
                 index_fg += 2
-                Gewinn_nach_GewSt = summe
+                Gewinn_nach_GewSt = summeKap
                 fg.Item(index_fg, 1) = "Gewinn vor Gewerbesteuer"
-                fg.Item(index_fg, 3) = summe
+                fg.Item(index_fg, 3) = summeKap
 
                 ' The same year switch applies to the corporate tax base: trade tax is
                 ' deducted only before 2008.
@@ -361,8 +354,8 @@ Partial Public Class Form1
                 Anteil_zvE = 0
                 ' For whole years, <= 2007 is the same test as < 2008 used above.
                 If CDbl(combo1.Text) <= 2007 Then
-                    Gewinn_Gesamt = sume - GewSteuer
-                    Rest_zvE = sume - GewSteuer
+                    Gewinn_Gesamt = summe - GewSteuer
+                    Rest_zvE = summe - GewSteuer
                     fg.Item(z, 1) = "Gewinn nach Gewerbesteuer"
                     fg.Item(z, 2) = Rest_zvE
                     z += 1
@@ -375,8 +368,8 @@ Partial Public Class Form1
                     Anteil_zvE = -GewSteuer * Beteiligung.Value / 100
                     Rest_zvE += GewSteuer
                 Else
-                    Gewinn_Gesamt = sume
-                    Rest_zvE = sume
+                    Gewinn_Gesamt = summe
+                    Rest_zvE = summe
                     fg.Item(z, 1) = "Gewinn vor Gewerbesteuer"
                     fg.Item(z, 2) = Rest_zvE
                 End If
@@ -572,7 +565,6 @@ Partial Public Class Form1
                 fg.Item(index_fg, 4) = Nübrige.Value
 
                 index_fg += 1
-                index_so_einkünfte = index_fg
                 fg.Item(index_fg, 1) = "...Kapitalvermögen"
                 fg.Item(index_fg, 2) = Einkommen
                 fg.Item(index_fg, 3) = Kapital
@@ -613,7 +605,7 @@ Partial Public Class Form1
 
                 ' Trade tax credit for the retained-profit variant uses both the partner's own
                 ' and his firm share of tax measure and trade tax.
-                Call anrechGewerbesteuer(CInt(CDbl(combo1.Text)), Einkommenoest1, Thesbetrag, Nachbetrag, GSEMessbetrag.Value + GesmessbetragFirma.Value, antGewSteu.Value + antGewSteuFirma.Value, GSE.Value + GSEFirma.Value, EinkgesSumme, anrechenbareGewerbesteuer1)
+                Call anrechGewerbesteuer(CInt(combo1.Text), Einkommenoest1, Thesbetrag, Nachbetrag, GSEMessbetrag.Value + GesmessbetragFirma.Value, antGewSteu.Value + antGewSteuFirma.Value, GSE.Value + GSEFirma.Value, EinkgesSumme, anrechenbareGewerbesteuer1)
 
                 If KapitalTemp > 0 Then
                     Abgeltungsteuer1 = 0.25 * KapitalTemp
@@ -636,7 +628,7 @@ Partial Public Class Form1
 
                 ' The corporate variant gets only the partner's own tax measure and trade tax,
                 ' with no retained or deferred amounts.
-                Call anrechGewerbesteuer(CInt(CDbl(combo1.Text)), Einkommenoest2, 0, 0, GSEMessbetrag.Value, antGewSteu.Value, GSE.Value, EinkgesSummeKap, anrechenbareGewerbesteuer2)
+                Call anrechGewerbesteuer(CInt(combo1.Text), Einkommenoest2, 0, 0, GSEMessbetrag.Value, antGewSteu.Value, GSE.Value, EinkgesSummeKap, anrechenbareGewerbesteuer2)
 
                 If KapitalTempKap > 0 Then
                     Abgeltungsteuer1 = 0.25 * KapitalTempKap
@@ -654,7 +646,7 @@ Partial Public Class Form1
 
                 Call EstModul(fg, zvETariflich, Progeinkommen.Value, combo2.SelectedIndex + 1, Val(Str(combo1.Text)), EinkommenoestTariflich, zschatztemp3, GSE.Value + GSEFirma.Value, 0, SArbeit.Value + LuF.Value, EinkGes, 0)
 
-                Call anrechGewerbesteuer(CInt(CDbl(combo1.Text)), EinkommenoestTariflich, 0, 0, GSEMessbetrag.Value + GesmessbetragFirma.Value, antGewSteu.Value + antGewSteuFirma.Value, GSE.Value + GSEFirma.Value, EinkgesSummeTariflich, anrechenbareGewerbesteuer2Tariflich)
+                Call anrechGewerbesteuer(CInt(combo1.Text), EinkommenoestTariflich, 0, 0, GSEMessbetrag.Value + GesmessbetragFirma.Value, antGewSteu.Value + antGewSteuFirma.Value, GSE.Value + GSEFirma.Value, EinkgesSummeTariflich, anrechenbareGewerbesteuer2Tariflich)
 
                 If KapitalTemp > 0 Then
                     Abgeltungsteuer1 = 0.25 * KapitalTemp

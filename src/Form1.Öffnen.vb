@@ -11,7 +11,6 @@ Partial Public Class Form1
         ' Record numbers in random mode start at 1. z is raised by one after every read, so it
         ' always points at the next record.
         z = 1
-        Dim dummy = ""
         Me.Focus()
         Try
             OpenFileDialog1.Filter = "(*.RFV)|*.RFV"

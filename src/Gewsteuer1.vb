@@ -7,7 +7,7 @@ Module Gewsteuer1
     Public Sub Gewsteuer(ByVal Veranljahr As Integer, ByVal EURO As Integer, ByVal Einko As String, ByVal HSatz As String, ByVal Gesellschaftsform As Integer, ByRef Gewerbsteuer As Double, ByRef Gewverlustvortrag As Double, ByRef Meßbetrag As Double, ByRef Gewerbeertrag As Double, ByVal Berechnungsmethode As Integer, ByVal EÜR As Integer, ByRef Nutzbarerverlustvortrag As Double)
         'Berechnungsmethode:    0: Steuervorauszahlung, 1: Steuerrückstellung, 2: Betriebsvermögensvergleich, 3: Körperschaftsteuer
         'Variablen definieren
-        Dim Gewerbsteuer_array(10), Hebesatz, VZ, Meßbetrag_array(10), bb_array(10), dummy
+        Dim Gewerbsteuer_array(10), Hebesatz, VZ, Meßbetrag_array(10), bb_array(10), Verlustanteil
         Dim max As Integer
         'Einkommen in Zahl wandeln
         Dim Einko_zahl As Object = Val(Einko)
@@ -44,11 +44,11 @@ Module Gewsteuer1
                 Else
                     Dim Verlustsumme As Object
                     Verlustsumme = bb - 1000000
-                    dummy = 0.6 * Verlustsumme
+                    Verlustanteil = 0.6 * Verlustsumme
                     Dim Grenzpunkt As Object
                     Grenzpunkt = Gewverlustvortrag - 1000000
-                    If dummy < Grenzpunkt Then
-                        Nutzbarerverlustvortrag = 1000000 + dummy
+                    If Verlustanteil < Grenzpunkt Then
+                        Nutzbarerverlustvortrag = 1000000 + Verlustanteil
                     Else
                         Nutzbarerverlustvortrag = 1000000 + Grenzpunkt
                     End If
@@ -101,7 +101,7 @@ Module Gewsteuer1
             Gewerbsteuer = Meßbetrag * Hebesatz / 100 / VZ
             'Gewerbesteuerkorrektur für Rücklagenberechnung
             If Berechnungsmethode = 1 Then
-                If Val(Str(Veranljahr)) >= 1996 Then
+                If Veranljahr >= 1996 Then
                     'Hintergrund: Abzugsfähigkeit der Steuern: 22,222
                     Gewerbsteuer = Gewerbsteuer * 5 / 6
                 Else

@@ -61,37 +61,37 @@ Module Körperschaftsteuer
             Körperschaftsteuer = 0
             Solizuschlag = 0
         End If
-        Dim köstgutschriftsatz As Double
+        Dim köstgutschrift As Double
         For X As Integer = 1 To 10
             If Ausschüttung < 0 Then Ausschüttung = 0
             ' The credit is one sixth of the distribution; 60,000 gives 10,000.
-            köstgutschriftsatz = (1 / 6) * Ausschüttung
+            köstgutschrift = (1 / 6) * Ausschüttung
 
             ' Years 2003 to 2005 and after 2006 give no credit, so only 2006 and years before 2003
             ' reach the spreading branch.
             If (VJahr >= 2003) And (VJahr <= 2005) Or (VJahr > 2006) Then
-                köstgutschriftsatz = 0 'Die Inanspruchnahme des Eigenkapitalzugangs führt zu keinem Köst-Guthaben
+                köstgutschrift = 0 'Die Inanspruchnahme des Eigenkapitalzugangs führt zu keinem Köst-Guthaben
             ElseIf VJahr > 2019 Then
-                köstgutschriftsatz = 0 'Die Steuerentlastung ist für Ausschüttungen zulässig, die bis spätestens zum Ende des zehnten auf die zugangsverwendung folgenden Wirtschaftsjahres geleistet werden
+                köstgutschrift = 0 'Die Steuerentlastung ist für Ausschüttungen zulässig, die bis spätestens zum Ende des zehnten auf die zugangsverwendung folgenden Wirtschaftsjahres geleistet werden
             Else 'Ausschüttbare Ewinne höhern sich jährlich und beeinflussen damit den KöstGuthabensatz
                 Dim Köstguthabenzugang As Double
                 ' The credit balance is spread evenly over the years left until 2020. Example:
                 ' 140,000 in 2006 gives 140,000 / 14 = 10,000 per year.
                 Köstguthabenzugang = Köstguthaben / (2020 - VJahr)
-                If köstgutschriftsatz > Köstguthabenzugang Then
-                    köstgutschriftsatz = Köstguthabenzugang
+                If köstgutschrift > Köstguthabenzugang Then
+                    köstgutschrift = Köstguthabenzugang
                 End If
             End If
-            If köstgutschriftsatz > Köstguthaben Then
-                köstgutschriftsatz = Köstguthaben
+            If köstgutschrift > Köstguthaben Then
+                köstgutschrift = Köstguthaben
             End If
         Next
         ' Tax falls below zero when the credit exceeds it. The surcharge is then recomputed from
         ' the reduced tax.
-        Körperschaftsteuer = Körperschaftsteuer - köstgutschriftsatz
+        Körperschaftsteuer = Körperschaftsteuer - köstgutschrift
         Solizuschlag = Körperschaftsteuer * Solisatz
 
         'Köstguthabenrest
-        Köstguthabenrest = Köstguthaben - köstgutschriftsatz
+        Köstguthabenrest = Köstguthaben - köstgutschrift
     End Sub
 End Module

@@ -69,8 +69,6 @@ End Module
 ''' </summary>
 Public Class FlexPdfCreator
 
-    Dim y As New SaveFileDialog()
-    Dim dateiname As String = ""
     Dim Headline, Fuß_Zeile As String
     Dim Breit As Boolean
     Private _images As System.Collections.ArrayList
@@ -160,15 +158,15 @@ Public Class FlexPdfCreator
         If index = 0 Then
             Dim maxSize As SizeF
             For Each tile As Image In _images
-                maxSize.Height = Math.Max(maxSize.Height, CSng(tile.Height))
-                maxSize.Width = Math.Max(maxSize.Width, CSng(tile.Width))
+                maxSize.Height = Math.Max(maxSize.Height, tile.Height)
+                maxSize.Width = Math.Max(maxSize.Width, tile.Width)
             Next
             Dim pageSize As SizeF = bounds.Size
             _zoom = 1.0F
             Dim zoomX As Single = pageSize.Width / maxSize.Width
             Dim zoomY As Single = pageSize.Height / maxSize.Height
             If zoomX < 1.0F OrElse zoomY < 1.0F Then
-                _zoom = CSng(Math.Min(zoomX, zoomY) * 1.0)
+                _zoom = Math.Min(zoomX, zoomY)
             End If
         End If
 
@@ -184,7 +182,6 @@ Public Class FlexPdfCreator
             ORect.Height = 50
         End If
 
-        Dim text As String = "Some long string to be rendered into a small rectangle. "
         Dim sf As New StringFormat()
         sf.Alignment = StringAlignment.Near
         sf.LineAlignment = StringAlignment.Center

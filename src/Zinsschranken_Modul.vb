@@ -48,9 +48,7 @@ Module Zinsschranken_Modul
             ' EBITDA = profit + interest expense − interest income + AfA. For example, 1,000,000 +
             ' 5,000,000 − 500,000 + 200,000 = 5,700,000, and 30% of that is 1,710,000.
             fgZinsschranke(5, 2) = fgZinsschranke(1, 2) + fgZinsschranke(3, 2) - fgZinsschranke(2, 2) + fgZinsschranke(4, 2)
-            Dim Prozent30 As Double
-            Prozent30 = 0.3 * fgZinsschranke(5, 2)
-            fgZinsschranke(6, 2) = Prozent30
+            fgZinsschranke(6, 2) = 0.3 * fgZinsschranke(5, 2)
             ' The EBITDA carryforward only counts from 2010 on.
             If Jahr >= 2010 Then
                 fgZinsschranke(7, 2) = EBITDA_Vortrag
