@@ -411,7 +411,7 @@ Partial Public Class Form1
     End Try
     FileClose(1)
   End Sub
-  Private Sub p_Click(sender As Object, e As EventArgs) Handles p.Click
+  Private Sub ToolStripButtonDrucken_Click(sender As Object, e As EventArgs) Handles ToolStripButtonDrucken.Click
     ' Formatting runs first so the grid is printed in its print layout.
     Druckformatierung()
     drucken()

@@ -21,7 +21,7 @@ Partial Class Form1
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.WwwdalberacomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PrintDialog1 = New System.Windows.Forms.PrintDialog
-        Me.fff = New System.Windows.Forms.StatusStrip
+        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
         Me.TTs = New System.Windows.Forms.ToolStripStatusLabel
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
@@ -37,7 +37,7 @@ Partial Class Form1
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
         Me.DruckenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
-        Me.SpeichernUnterToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.SpeichernUnterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RückgängigToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BearbeitenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BeendenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -45,7 +45,7 @@ Partial Class Form1
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.ÖffnenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
-        Me.SpeichernUnterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SpeichernToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.TabC = New System.Windows.Forms.TabControl
         Me.TabPage1 = New System.Windows.Forms.TabPage
@@ -302,7 +302,7 @@ Partial Class Form1
         Me.ToolStripButtonNeu = New System.Windows.Forms.ToolStripButton
         Me.ToolStripButtonSpeichern = New System.Windows.Forms.ToolStripButton
         Me.Berechnen = New System.Windows.Forms.ToolStripButton
-        Me.p = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripButtonDrucken = New System.Windows.Forms.ToolStripButton
         Me.ToolStripExcel = New System.Windows.Forms.ToolStripButton
         Me.Export = New System.Windows.Forms.ToolStripButton
         Me.C1XLBook1 = New C1.C1Excel.C1XLBook
@@ -310,7 +310,7 @@ Partial Class Form1
         CType(Me.fgEst, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox15.SuspendLayout()
         CType(Me.fg, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.fff.SuspendLayout()
+        Me.StatusStrip1.SuspendLayout()
         CType(Me.Jahresüberschuss, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Beteiligung, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.nabzBA, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -567,14 +567,14 @@ Partial Class Form1
         Me.PrintDialog1.AllowCurrentPage = True
         Me.PrintDialog1.UseEXDialog = True
         '
-        'fff
+        'StatusStrip1
         '
-        Me.fff.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TTs, Me.ToolStripStatusLabel1})
-        Me.fff.Location = New System.Drawing.Point(0, 679)
-        Me.fff.Name = "fff"
-        Me.fff.Size = New System.Drawing.Size(1017, 22)
-        Me.fff.TabIndex = 57
-        Me.fff.Text = "StatusStrip1"
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TTs, Me.ToolStripStatusLabel1})
+        Me.StatusStrip1.Location = New System.Drawing.Point(0, 679)
+        Me.StatusStrip1.Name = "StatusStrip1"
+        Me.StatusStrip1.Size = New System.Drawing.Size(1017, 22)
+        Me.StatusStrip1.TabIndex = 57
+        Me.StatusStrip1.Text = "StatusStrip1"
         '
         'TTs
         '
@@ -751,14 +751,14 @@ Partial Class Form1
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
         Me.ToolStripSeparator2.Size = New System.Drawing.Size(229, 6)
         '
-        'SpeichernUnterToolStripMenuItem1
+        'SpeichernUnterToolStripMenuItem
         '
-        Me.SpeichernUnterToolStripMenuItem1.Name = "SpeichernUnterToolStripMenuItem1"
-        Me.SpeichernUnterToolStripMenuItem1.ShortcutKeyDisplayString = "Strg+S+Shift"
-        Me.SpeichernUnterToolStripMenuItem1.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+        Me.SpeichernUnterToolStripMenuItem.Name = "SpeichernUnterToolStripMenuItem"
+        Me.SpeichernUnterToolStripMenuItem.ShortcutKeyDisplayString = "Strg+S+Shift"
+        Me.SpeichernUnterToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
                     Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
-        Me.SpeichernUnterToolStripMenuItem1.Size = New System.Drawing.Size(232, 22)
-        Me.SpeichernUnterToolStripMenuItem1.Text = "Speichern unter"
+        Me.SpeichernUnterToolStripMenuItem.Size = New System.Drawing.Size(232, 22)
+        Me.SpeichernUnterToolStripMenuItem.Text = "Speichern unter"
         '
         'RückgängigToolStripMenuItem
         '
@@ -789,7 +789,7 @@ Partial Class Form1
         '
         'ToolStripMenuItem1
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NeuToolStripMenuItem, Me.ÖffnenToolStripMenuItem, Me.ToolStripSeparator1, Me.SpeichernUnterToolStripMenuItem, Me.SpeichernUnterToolStripMenuItem1, Me.ToolStripSeparator2, Me.DruckenToolStripMenuItem, Me.BeendenToolStripMenuItem})
+        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NeuToolStripMenuItem, Me.ÖffnenToolStripMenuItem, Me.ToolStripSeparator1, Me.SpeichernToolStripMenuItem, Me.SpeichernUnterToolStripMenuItem, Me.ToolStripSeparator2, Me.DruckenToolStripMenuItem, Me.BeendenToolStripMenuItem})
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         Me.ToolStripMenuItem1.Size = New System.Drawing.Size(44, 20)
         Me.ToolStripMenuItem1.Text = "Datei"
@@ -806,12 +806,12 @@ Partial Class Form1
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(229, 6)
         '
-        'SpeichernUnterToolStripMenuItem
+        'SpeichernToolStripMenuItem
         '
-        Me.SpeichernUnterToolStripMenuItem.Name = "SpeichernUnterToolStripMenuItem"
-        Me.SpeichernUnterToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
-        Me.SpeichernUnterToolStripMenuItem.Size = New System.Drawing.Size(232, 22)
-        Me.SpeichernUnterToolStripMenuItem.Text = "Speichern"
+        Me.SpeichernToolStripMenuItem.Name = "SpeichernToolStripMenuItem"
+        Me.SpeichernToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
+        Me.SpeichernToolStripMenuItem.Size = New System.Drawing.Size(232, 22)
+        Me.SpeichernToolStripMenuItem.Text = "Speichern"
         '
         'MenuStrip1
         '

@@ -343,7 +343,7 @@ Partial Class Form1
         Me.ToolStrip1.BackgroundImage = CType(resources.GetObject("ToolStrip1.BackgroundImage"), System.Drawing.Image)
         Me.ToolStrip1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButtonNeu, Me.ToolStripButtonSpeichern, Me.Berechnen, Me.p, Me.ToolStripExcel, Me.Export})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButtonNeu, Me.ToolStripButtonSpeichern, Me.Berechnen, Me.ToolStripButtonDrucken, Me.ToolStripExcel, Me.Export})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 24)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(1017, 27)
@@ -385,17 +385,17 @@ Partial Class Form1
         Me.Berechnen.Size = New System.Drawing.Size(82, 24)
         Me.Berechnen.Text = "Berechnen"
         '
-        'p
+        'ToolStripButtonDrucken
         '
-        Me.p.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.p.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.p.Image = CType(resources.GetObject("p.Image"), System.Drawing.Image)
-        Me.p.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.p.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.p.Margin = New System.Windows.Forms.Padding(10, 1, 0, 2)
-        Me.p.Name = "p"
-        Me.p.Size = New System.Drawing.Size(70, 24)
-        Me.p.Text = "Drucken"
+        Me.ToolStripButtonDrucken.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripButtonDrucken.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ToolStripButtonDrucken.Image = CType(resources.GetObject("ToolStripButtonDrucken.Image"), System.Drawing.Image)
+        Me.ToolStripButtonDrucken.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.ToolStripButtonDrucken.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButtonDrucken.Margin = New System.Windows.Forms.Padding(10, 1, 0, 2)
+        Me.ToolStripButtonDrucken.Name = "ToolStripButtonDrucken"
+        Me.ToolStripButtonDrucken.Size = New System.Drawing.Size(70, 24)
+        Me.ToolStripButtonDrucken.Text = "Drucken"
         '
         'ToolStripExcel
         '
@@ -429,7 +429,7 @@ Partial Class Form1
         Me.Controls.Add(Me.EG)
         Me.Controls.Add(Me.TabC)
         Me.Controls.Add(Me.GroupBox2)
-        Me.Controls.Add(Me.fff)
+        Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.ToolStrip1)
         Me.Controls.Add(Me.MenuStrip1)
         Me.HelpProvider1.SetHelpNavigator(Me, System.Windows.Forms.HelpNavigator.TableOfContents)
@@ -441,8 +441,8 @@ Partial Class Form1
         CType(Me.fgEst, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox15.ResumeLayout(False)
         CType(Me.fg, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.fff.ResumeLayout(False)
-        Me.fff.PerformLayout()
+        Me.StatusStrip1.ResumeLayout(False)
+        Me.StatusStrip1.PerformLayout()
         CType(Me.Jahresüberschuss, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Beteiligung, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.nabzBA, System.ComponentModel.ISupportInitialize).EndInit()

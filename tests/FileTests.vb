@@ -11,7 +11,7 @@ Public Class FileTests
                    Dim form = UI.MainForm()
                    Dim path = TempFile()
                    form.Jahresüberschuss.Value = 70000
-                   Dim seen = UI.Answering(UI.FileDialog(path, "Save"), Sub() form.SpeichernUnterToolStripMenuItem1.PerformClick())
+                   Dim seen = UI.Answering(UI.FileDialog(path, "Save"), Sub() form.SpeichernUnterToolStripMenuItem.PerformClick())
                    Assert.Single(seen)
                    Assert.True(IO.File.Exists(path))
                    Assert.Equal(path, form.TTs.Text)

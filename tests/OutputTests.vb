@@ -36,7 +36,7 @@ Public Class OutputTests
                                     If preview AndAlso pages = 0 AndAlso ticks < 50 Then Return False
                                     f.Close()
                                     Return True
-                                End Function, Sub() form.p.PerformClick())
+                                End Function, Sub() form.ToolStripButtonDrucken.PerformClick())
                    RemoveHandler doc.PrintPage, count
                    Assert.True(preview)
                    Assert.True(pages >= 1)
