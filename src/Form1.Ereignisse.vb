@@ -18,10 +18,10 @@ Partial Public Class Form1
                 fg.Rows(ct).Height = 20
             Next
 
-            ' The row numbers below are fixed positions in the grid layout, and Index1 and index2
-            ' bound the sections for views 1 and 2; a change to the layout must move them
-            ' together. An index past the last row jumps to the Catch and skips making the grid
-            ' visible again.
+            ' The row numbers below are fixed positions in the grid layout, and
+            ' endeSteuernGesellschaft and endeSteuernGesellschafter bound the sections for views 1
+            ' and 2; a change to the layout must move them together. An index past the last row
+            ' jumps to the Catch and skips making the grid visible again.
             If combo5.SelectedIndex = 0 Then
 
                 For ct = 1 To 69
@@ -40,7 +40,7 @@ Partial Public Class Form1
                 fg.Cols(5).Width = 0
 
             ElseIf combo5.SelectedIndex = 1 Then
-                For ct = Index1 + 1 To fg.Rows.Count - 1
+                For ct = endeSteuernGesellschaft + 1 To fg.Rows.Count - 1
                     fg.Rows(ct).Height = 0
                 Next ct
 
@@ -51,11 +51,11 @@ Partial Public Class Form1
                 fg.Cols(5).Width = 0
 
             ElseIf combo5.SelectedIndex = 2 Then
-                For ct = 1 To Index1 + 1
+                For ct = 1 To endeSteuernGesellschaft + 1
                     fg.Rows(ct).Height = 0
                 Next ct
 
-                For ct = index2 + 1 To fg.Rows.Count - 1
+                For ct = endeSteuernGesellschafter + 1 To fg.Rows.Count - 1
                     fg.Rows(ct).Height = 0
                 Next ct
 

@@ -342,7 +342,7 @@ Partial Public Class Form1
                 fg.Item(index_fg, 2) = GewSteuer
                 fg.Item(index_fg, 3) = GewSteuerKap + KöStKap + SoliKap
                 fg.Item(index_fg, 4) = GewSteuer
-                Index1 = index_fg
+                endeSteuernGesellschaft = index_fg
 
                 'Aufteilung auf die Gesellschafter
                 z = 89
@@ -824,7 +824,7 @@ Partial Public Class Form1
                 fg.Item(index_fg, 1) = "Nachsteuer 25%"
                 fg.Item(index_fg, 2) = Thesbetrag * 1.2980375 * 0.25
                 index_fg += 1
-                index2 = index_fg
+                endeSteuernGesellschafter = index_fg
 
                 'Zusammenfassung
                 fg.Item(70, 1) = "Firmenebene:"

@@ -87,12 +87,10 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' These start at 0, which is also a legal index for Windows Forms lists and tabs, so 0 alone
-    ''' does not show that nothing was stored. VB names are not case-sensitive, so Index1 and index2
-    ''' differ only by their digit.
+    ''' does not show that nothing was stored.
     ''' </summary>
-    Private Index1 As Integer
-    Private index2 As Integer
-    Private index3 As Integer
+    Private endeSteuernGesellschaft As Integer
+    Private endeSteuernGesellschafter As Integer
 
     ''' <summary>
     ''' Object can hold Nothing or any boxed value. Comparing two Object values with = is resolved

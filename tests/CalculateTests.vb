@@ -62,17 +62,17 @@ Public Class CalculateTests
                    Dim form = UI.MainForm()
                    Calculate(form)
                    Dim fg = form.fg
-                   Dim index1 = CInt(UI.Field(form, "Index1"))
+                   Dim endeSteuernGesellschaft = CInt(UI.Field(form, "endeSteuernGesellschaft"))
                    Assert.Equal(0, fg.Rows(10).Height)
                    Assert.Equal(20, fg.Rows(74).Height)
                    Assert.Equal(0, fg.Rows(89).Height)
                    form.combo5.SelectedIndex = 1
                    Assert.Equal(20, fg.Rows(2).Height)
-                   Assert.Equal(0, fg.Rows(index1 + 1).Height)
+                   Assert.Equal(0, fg.Rows(endeSteuernGesellschaft + 1).Height)
                    Assert.Equal(0, fg.Cols(4).Width)
                    form.combo5.SelectedIndex = 2
-                   Assert.Equal(0, fg.Rows(index1).Height)
-                   Assert.Equal(20, fg.Rows(index1 + 2).Height)
+                   Assert.Equal(0, fg.Rows(endeSteuernGesellschaft).Height)
+                   Assert.Equal(20, fg.Rows(endeSteuernGesellschaft + 2).Height)
                    form.combo5.SelectedIndex = 3
                    Assert.Equal(20, fg.Rows(102).Height)
                    Assert.Equal(0, fg.Rows(110).Height)
