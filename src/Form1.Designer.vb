@@ -219,7 +219,7 @@ Partial Class Form1
         Me.HS2 = New C1.Win.C1Input.C1TextBox
         Me.Label79 = New System.Windows.Forms.Label
         Me.Label80 = New System.Windows.Forms.Label
-        Me.TABCinhalt = New System.Windows.Forms.TabPage
+        Me.TabPage7 = New System.Windows.Forms.TabPage
         Me.GroupBox9 = New System.Windows.Forms.GroupBox
         Me.WKDivKap = New C1.Win.C1Input.C1TextBox
         Me.Label23 = New System.Windows.Forms.Label
@@ -410,7 +410,7 @@ Partial Class Form1
         CType(Me.HS4, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.HS3, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.HS2, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.TABCinhalt.SuspendLayout()
+        Me.TabPage7.SuspendLayout()
         Me.GroupBox9.SuspendLayout()
         CType(Me.WKDivKap, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.WKübrigeZinsen, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -830,7 +830,7 @@ Partial Class Form1
         Me.TabC.Controls.Add(Me.TabPage5)
         Me.TabC.Controls.Add(Me.TabPage6)
         Me.TabC.Controls.Add(Me.TabPage8)
-        Me.TabC.Controls.Add(Me.TABCinhalt)
+        Me.TabC.Controls.Add(Me.TabPage7)
         Me.TabC.Controls.Add(Me.TabPage2)
         Me.TabC.Controls.Add(Me.TabPage4)
         Me.TabC.Location = New System.Drawing.Point(12, 54)

@@ -29,17 +29,17 @@ Partial Public Class Form1
         Me.Label80.TabIndex = 45
         Me.Label80.Text = "Gemeinde 1"
         '
-        'TABCinhalt
+        'TabPage7
         '
-        Me.TABCinhalt.Controls.Add(Me.GroupBox9)
-        Me.TABCinhalt.Controls.Add(Me.GroupBox10)
-        Me.TABCinhalt.Location = New System.Drawing.Point(4, 22)
-        Me.TABCinhalt.Name = "TABCinhalt"
-        Me.TABCinhalt.Padding = New System.Windows.Forms.Padding(3)
-        Me.TABCinhalt.Size = New System.Drawing.Size(466, 594)
-        Me.TABCinhalt.TabIndex = 8
-        Me.TABCinhalt.Text = "Privat I"
-        Me.TABCinhalt.UseVisualStyleBackColor = True
+        Me.TabPage7.Controls.Add(Me.GroupBox9)
+        Me.TabPage7.Controls.Add(Me.GroupBox10)
+        Me.TabPage7.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage7.Name = "TabPage7"
+        Me.TabPage7.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage7.Size = New System.Drawing.Size(466, 594)
+        Me.TabPage7.TabIndex = 8
+        Me.TabPage7.Text = "Privat I"
+        Me.TabPage7.UseVisualStyleBackColor = True
         '
         'GroupBox9
         '

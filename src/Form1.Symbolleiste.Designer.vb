@@ -553,7 +553,7 @@ Partial Class Form1
         CType(Me.HS4, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HS3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HS2, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.TABCinhalt.ResumeLayout(False)
+        Me.TabPage7.ResumeLayout(False)
         Me.GroupBox9.ResumeLayout(False)
         Me.GroupBox9.PerformLayout()
         CType(Me.WKDivKap, System.ComponentModel.ISupportInitialize).EndInit()
